@@ -40,7 +40,7 @@ Public Class Dialog1
     Private Sub TextBox_Text_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Text.KeyPress
         ' And binds tighter than Or, so this reads (32 to 127) Or control; control keys such as
         ' Backspace stay allowed.
-        If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 127 Or Char.IsControl(e.KeyChar) Then
+        If AscW(e.KeyChar) >= 32 And AscW(e.KeyChar) <= 127 Or Char.IsControl(e.KeyChar) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -52,7 +52,7 @@ Public Class Dialog1
         For Each c In Me.TextBox_Text.Text
             ' Any character outside 32 to 127, such as a pasted line break, clears the whole text
             ' rather than removing just that character.
-            If Asc(c) > 127 Or Asc(c) < 32 Then
+            If AscW(c) > 127 Or AscW(c) < 32 Then
                 Me.TextBox_Text.Clear()
             End If
         Next
@@ -63,13 +63,13 @@ Public Class Dialog1
     Private Sub TextBox_Num_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Num.KeyPress
         ' A leading "+" is accepted only when the caret is at position 0.
         If Me.TextBox_Num.SelectionStart = 0 Then
-            If Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = "+" Then
+            If Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Or e.KeyChar = "+" Then
                 e.Handled = False
             Else
                 e.Handled = True
             End If
         Else
-            If Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Then
+            If Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Then
                 e.Handled = False
             Else
                 e.Handled = True
@@ -85,9 +85,9 @@ Public Class Dialog1
         If hohm.Length > 0 Then
             ' Pasted text gets the same rule: an optional leading "+" followed by digits only,
             ' otherwise the field is emptied.
-            If hohm(0) = "+" Or Char.IsNumber(hohm(0)) Then
+            If hohm(0) = "+" Or Char.IsDigit(hohm(0)) Then
                 For i = 1 To hohm.Length - 1
-                    If Char.IsNumber(hohm(i)) = False Then
+                    If Char.IsDigit(hohm(i)) = False Then
                         illegal = True
                     End If
                 Next

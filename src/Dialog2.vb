@@ -57,7 +57,7 @@ Public Class Dialog2
             ' Keystrokes are only a first filter, with "+" accepted only at caret position 0.
             ' Control characters pass so Backspace and paste still work, and TextChanged checks
             ' the result.
-            If char.IsNumber(e.KeyChar) Or char.IsControl(e.KeyChar) Or e.KeyChar = "+" Then
+            If char.IsDigit(e.KeyChar) Or char.IsControl(e.KeyChar) Or e.KeyChar = "+" Then
                 e.Handled = False
             Else
                 e.Handled = True
@@ -65,7 +65,7 @@ Public Class Dialog2
 
         Else
 
-            If char.IsNumber(e.KeyChar) Or char.IsControl(e.KeyChar) Then
+            If char.IsDigit(e.KeyChar) Or char.IsControl(e.KeyChar) Then
                 e.Handled = False
             Else
                 e.Handled = True
@@ -86,9 +86,9 @@ Public Class Dialog2
         If c.Length > 0 Then
             ' The whole box is cleared, not just the bad character. For example "+39a" or "++39"
             ' empties the field, while an empty text counts as valid here and is caught on OK.
-            If c(0) = "+" Or Char.IsNumber(c(0)) Then
+            If c(0) = "+" Or Char.IsDigit(c(0)) Then
                 For i = 1 To c.Length - 1
-                    If Not Char.IsNumber(c(i)) Then
+                    If Not Char.IsDigit(c(i)) Then
                         errore = True
                     End If
                 Next
@@ -109,8 +109,8 @@ Public Class Dialog2
 
         ' Only codes 32 to 127 and Backspace (8) are accepted. Other control keys, such as Ctrl+V
         ' (22), are dropped.
-        If (Asc(e.KeyChar) >= Asc(" ") And _
-            Asc(e.KeyChar) <= Asc(ChrW(127))) Or Asc(e.KeyChar) = 8 Then
+        If (AscW(e.KeyChar) >= Asc(" ") And _
+            AscW(e.KeyChar) <= Asc(ChrW(127))) Or AscW(e.KeyChar) = 8 Then
 
             e.Handled = False
         Else
@@ -128,7 +128,7 @@ Public Class Dialog2
         Dim temp As Char
         For Each temp In TextBox_Text.Text
             ' The first character outside 32 to 127 clears the entire name.
-            If Asc(temp) > 127 Or Asc(temp) < 32 Then
+            If AscW(temp) > 127 Or AscW(temp) < 32 Then
                 'errore : svuoto la casella
                 TextBox_Text.Clear()
             End If

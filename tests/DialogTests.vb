@@ -157,11 +157,14 @@ Public Class DialogTests
                 Assert.True(Press(box, "9"c, 2))
                 Assert.True(Press(box, ChrW(8), 2))
                 Assert.False(Press(box, "+"c, 2))
+                Assert.False(Press(box, "²"c, 2))
                 box.Text = "+3912"
                 Assert.Equal("+3912", box.Text)
                 box.Text = "+39a"
                 Assert.Equal("", box.Text)
                 box.Text = "3+9"
+                Assert.Equal("", box.Text)
+                box.Text = "+39²"
                 Assert.Equal("", box.Text)
             Next
         End Using
@@ -173,6 +176,9 @@ Public Class DialogTests
         Using sms As New Dialog1()
             Assert.True(Press(sms.TextBox_Text, ChrW(22)))
             Assert.False(Press(sms.TextBox_Text, ChrW(233)))
+            Assert.False(Press(sms.TextBox_Text, "Д"c))
+            sms.TextBox_Text.Text = "Дима"
+            Assert.Equal("", sms.TextBox_Text.Text)
             sms.TextBox_Text.Text = "Hi" & vbCrLf & "there"
             Assert.Equal("", sms.TextBox_Text.Text)
             Assert.Equal("0/160", sms.Label3.Text)
@@ -186,6 +192,9 @@ Public Class DialogTests
             Assert.True(Press(entry.TextBox_Text, ChrW(8)))
             Assert.False(Press(entry.TextBox_Text, ChrW(22)))
             Assert.False(Press(entry.TextBox_Text, ChrW(233)))
+            Assert.False(Press(entry.TextBox_Text, "Д"c))
+            entry.TextBox_Text.Text = "Даша"
+            Assert.Equal("", entry.TextBox_Text.Text)
             entry.TextBox_Text.Text = "Anna" & vbTab
             Assert.Equal("", entry.TextBox_Text.Text)
         End Using
