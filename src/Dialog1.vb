@@ -13,8 +13,6 @@ Public Class Dialog1
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_OK.Click
         'Form Validation when OK Button is clicked.
-        Me.TextBox_Num.AutoCompleteCustomSource.Add(Me.TextBox_Num.Text)
-        Me.TextBox_Text.AutoCompleteCustomSource.Add(Me.TextBox_Text.Text)
         ErrorProvider1.Clear()
 
         ' The number is checked first, so only one error shows at a time.
@@ -26,6 +24,8 @@ Public Class Dialog1
                 ErrorProvider1.SetError(Me.TextBox_Text, MyResx.GetString("EC009"))
             Else
                 ErrorProvider1.Clear()
+                Me.TextBox_Num.AutoCompleteCustomSource.Add(Me.TextBox_Num.Text)
+                Me.TextBox_Text.AutoCompleteCustomSource.Add(Me.TextBox_Text.Text)
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             End If

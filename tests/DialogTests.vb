@@ -108,6 +108,7 @@ Public Class DialogTests
             Assert.Equal(res.GetString("EC009"), textError)
             Assert.Equal("", numberErrorAfterText)
             Assert.Equal(DialogResult.Cancel, cancelResult)
+            Assert.Equal(0, sms.TextBox_Num.AutoCompleteCustomSource.Count)
         End Using
     End Sub
 
