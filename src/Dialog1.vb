@@ -80,14 +80,14 @@ Public Class Dialog1
     Private Sub TextBox_Num_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Num.TextChanged
         Dim i As Int32
         Dim illegal As Boolean = False
-        Dim hohm As Char()
-        hohm = Me.TextBox_Num.Text.ToCharArray
-        If hohm.Length > 0 Then
+        Dim chars As Char()
+        chars = Me.TextBox_Num.Text.ToCharArray
+        If chars.Length > 0 Then
             ' Pasted text gets the same rule: an optional leading "+" followed by digits only,
             ' otherwise the field is emptied.
-            If hohm(0) = "+" Or Char.IsDigit(hohm(0)) Then
-                For i = 1 To hohm.Length - 1
-                    If Char.IsDigit(hohm(i)) = False Then
+            If chars(0) = "+" Or Char.IsDigit(chars(0)) Then
+                For i = 1 To chars.Length - 1
+                    If Char.IsDigit(chars(i)) = False Then
                         illegal = True
                     End If
                 Next
