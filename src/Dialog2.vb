@@ -140,7 +140,7 @@ Public Class Dialog2
     ''' <summary>
     ''' Resource strings overwrite the designer texts, so every key read here must exist in myResx.
     ''' </summary>
-    Private Sub AddSMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AddEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'carico le risorse
         If modifica_flag = True Then
