@@ -110,7 +110,7 @@ Public Class Dialog2
         ' Only codes 32 to 127 and Backspace (8) are accepted. Other control keys, such as Ctrl+V
         ' (22), are dropped.
         If (AscW(e.KeyChar) >= Asc(" ") And _
-            AscW(e.KeyChar) <= Asc(ChrW(127))) Or AscW(e.KeyChar) = 8 Then
+            AscW(e.KeyChar) <= 127) Or AscW(e.KeyChar) = 8 Then
 
             e.Handled = False
         Else
