@@ -56,8 +56,8 @@ Public Class Dialog1
                 Me.TextBox_Text.Clear()
             End If
         Next
-        ' The counter reads, for example, "42/160"; 160 matches the designer MaxLength.
-        Me.Label3.Text = Me.TextBox_Text.TextLength & "/160"
+        ' The counter reads, for example, "42/160", with the designer MaxLength after the slash.
+        Me.Label3.Text = Me.TextBox_Text.TextLength & "/" & Me.TextBox_Text.MaxLength
     End Sub
 
     Private Sub TextBox_Num_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Num.KeyPress
